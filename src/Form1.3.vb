@@ -27,9 +27,10 @@ Partial Public Class Form1
         End If
 
         Dim celeroton As String = myfiledialog.FileName
-        ' Strips the nodes folder prefix and then the extension, so "...\nodes\cs_airport.snl"
-        ' leaves "cs_airport". Both replacements are case-sensitive and must match exactly.
-        Dim leuron As String = celeroton.Replace(getmafukindirectory & "\nodes\", "")
+        ' Strips the nodes folder prefix, written with the system's separator, and then the
+        ' extension, so "...\nodes\cs_airport.snl" (".../nodes/cs_airport.snl" under Mono) leaves
+        ' "cs_airport". Both replacements are case-sensitive and must match exactly.
+        Dim leuron As String = celeroton.Replace(Path.Combine(getmafukindirectory, "nodes") & Path.DirectorySeparatorChar, "")
         Dim acideron As String = leuron.Replace(".snl", "")
 
         TextBox33.Text = acideron
@@ -41,10 +42,10 @@ Partial Public Class Form1
         ' The paths are quoted so spaces survive, but the map name is not, so it must contain no
         ' spaces.
         Dim queccecotaaster As Object = """C:\Program Files\Steam\Steam.exe"" -applaunch 220 -game " & """" & getmafukindirectory & """" & " +map " & TextBox33.Text
-        ' Removing "\mapadd" turns the mapadd folder into the mod root for -game, e.g.
-        ' "D:\SMOD\mapadd" becomes "D:\SMOD". Replace removes every occurrence, including any
-        ' inside the map name.
-        Dim zerddechabasdfa As Object = queccecotaaster.replace("\mapadd", "")
+        ' Removing the separator and "mapadd" turns the mapadd folder into the mod root for
+        ' -game, e.g. "D:\SMOD\mapadd" becomes "D:\SMOD" (and "/home/SMOD/mapadd" "/home/SMOD"
+        ' under Mono). Replace removes every occurrence, including any inside the map name.
+        Dim zerddechabasdfa As Object = queccecotaaster.replace(Path.DirectorySeparatorChar & "mapadd", "")
         launched = Shell(zerddechabasdfa, AppWinStyle.MinimizedFocus)
     End Sub
 
