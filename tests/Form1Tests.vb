@@ -42,22 +42,13 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub CreateMapaddFilesWithoutAMapNameWritesNothing()
+    <Theory>
+    <InlineData("", 0)>
+    <InlineData("cs_test", -1)>
+    Public Sub CreateMapaddFilesWithoutAMapNameOrMapTypeWritesNothing(mapName As String, mapType As Integer)
         Using driver As New FormDriver()
-            driver.Find(Of ComboBox)("ComboBox1").SelectedIndex = 0
-
-            driver.Press("Button1")
-
-            Assert.Equal(1, driver.MessageBoxes)
-            Assert.Equal({"nodes"}, Directory.GetFileSystemEntries(driver.MapaddFolder).Select(AddressOf Path.GetFileName))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub CreateMapaddFilesWithoutAMapTypeWritesNothing()
-        Using driver As New FormDriver()
-            driver.Find(Of TextBox)("TextBox33").Text = "cs_test"
+            driver.Find(Of TextBox)("TextBox33").Text = mapName
+            driver.Find(Of ComboBox)("ComboBox1").SelectedIndex = mapType
 
             driver.Press("Button1")
 
