@@ -112,4 +112,26 @@ Public Class Form1Tests
             End Using
         End Using
     End Sub
+
+    <Theory>
+    <InlineData("Button3")>
+    <InlineData("Button4")>
+    Public Sub InstructionsAndSnlFileHelpShowOneMessage(button As String)
+        Using driver As New FormDriver()
+            driver.Press(button)
+
+            Assert.Equal(1, driver.MessageBoxes)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesForm1()
+        Using driver As New FormDriver()
+            driver.Press("Button2")
+            Application.DoEvents()
+
+            Assert.False(driver.Form.Visible)
+            Assert.Empty(Application.OpenForms)
+        End Using
+    End Sub
 End Class
