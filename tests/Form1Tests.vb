@@ -98,17 +98,23 @@ Public Class Form1Tests
     <Fact>
     Public Sub LaunchRunsSteamWithTheModFolderAboveMapaddAndTheMap()
         Using driver As New FormDriver()
-            Dim launched = Path.Combine(driver.GameFolder, "launched.txt")
-            Using New SteamOnPath(driver.GameFolder, launched)
+            Using steam As New StandInOnPath(driver.GameFolder, "C:\Program Files\Steam\Steam.exe", Path.Combine(driver.GameFolder, "launched.txt"))
                 driver.Find(Of TextBox)("TextBox33").Text = "cs_airport"
 
                 driver.Press("Button5")
 
-                Dim waited = Stopwatch.StartNew()
-                While Not File.Exists(launched) AndAlso waited.Elapsed.TotalSeconds < 10
-                    Threading.Thread.Sleep(50)
-                End While
-                Assert.Equal({"-applaunch", "220", "-game", driver.GameFolder, "+map", "cs_airport"}, File.ReadAllLines(launched))
+                Assert.Equal({"-applaunch", "220", "-game", driver.GameFolder, "+map", "cs_airport"}, steam.Output())
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClickingTheNodesPictureOpensTheNodesSiteInTheBrowser()
+        Using driver As New FormDriver()
+            Using browser As New StandInOnPath(driver.GameFolder, "http://mapadd-nodes.example/home6", Path.Combine(driver.GameFolder, "opened.txt"))
+                driver.Press("PictureBox3")
+
+                Assert.Equal({"http://mapadd-nodes.example/home6"}, browser.Output())
             End Using
         End Using
     End Sub

@@ -24,15 +24,21 @@ Public Class FormDriver
     End Function
 
     ''' <summary>
-    ''' Clicks the button. A message box is answered with its OK button. A file dialog has Cancel
-    ''' pressed when fileName is Nothing; else it is sent to fileName's folder first, as Mono's dialog
-    ''' may open in a folder of an earlier run that is gone, and then fileName is opened.
+    ''' Clicks the control: a button by PerformClick, else by raising Click as a user's mouse click
+    ''' does. A message box is answered with its OK button. A file dialog has Cancel pressed when
+    ''' fileName is Nothing; else it is sent to fileName's folder first, as Mono's dialog may open in
+    ''' a folder of an earlier run that is gone, and then fileName is opened.
     ''' </summary>
-    Public Sub Press(button As String, Optional fileName As String = Nothing)
+    Public Sub Press(name As String, Optional fileName As String = Nothing)
         Using answerer As New System.Windows.Forms.Timer With {.Interval = 50}
             AddHandler answerer.Tick, Sub() Answer(fileName)
             answerer.Start()
-            Find(Of Button)(button).PerformClick()
+            Dim control = Find(Of Control)(name)
+            If TypeOf control Is Button Then
+                CType(control, Button).PerformClick()
+            Else
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+            End If
         End Using
     End Sub
 
@@ -63,27 +69,42 @@ Public Class FormDriver
 End Class
 
 ''' <summary>
-''' Test helper: puts a folder first on PATH whose C:\Program Files\Steam\Steam.exe runs the
-''' stand-in in stubs/ with the arguments it gets and saves what the stand-in prints in a file.
+''' Test helper: puts a folder first on PATH in which the name that the program starts, such as
+''' C:\Program Files\Steam\Steam.exe, runs the stand-in of that name in stubs/ with the arguments it
+''' gets and saves what the stand-in prints in a file, which Output reads.
 ''' </summary>
-Public Class SteamOnPath
+Public Class StandInOnPath
     Implements IDisposable
 
     Private ReadOnly OldPath As String = Environment.GetEnvironmentVariable("PATH")
+    Private ReadOnly OutputFile As String
 
-    Public Sub New(folder As String, output As String)
+    Public Sub New(folder As String, name As String, output As String)
+        OutputFile = output
         Dim stubs = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
         While Not Directory.Exists(Path.Combine(stubs.FullName, "stubs"))
             stubs = stubs.Parent
         End While
-        Dim wrapper = Path.Combine(folder, "C:", "Program Files", "Steam", "Steam.exe")
+        Dim standIn = name.Replace("\", "/")
+        Dim wrapper = Path.Combine(folder, standIn)
         Directory.CreateDirectory(Path.GetDirectoryName(wrapper))
         File.WriteAllText(wrapper, "#!/bin/sh" & vbLf &
-            """" & Path.Combine(stubs.FullName, "stubs", "C:", "Program Files", "Steam", "Steam.exe") & """ ""$@"" > """ & output & ".part"" && mv """ & output & ".part"" """ & output & """" & vbLf)
+            """" & Path.Combine(stubs.FullName, "stubs", standIn) & """ ""$@"" > """ & output & ".part"" && mv """ & output & ".part"" """ & output & """" & vbLf)
         Process.Start("chmod", "+x """ & wrapper & """").WaitForExit()
-        Process.Start(New ProcessStartInfo("ln", "-s ""C:/Program Files/Steam/Steam.exe"" ""C:\Program Files\Steam\Steam.exe""") With {.WorkingDirectory = folder, .UseShellExecute = False}).WaitForExit()
+        If standIn <> name Then
+            Process.Start(New ProcessStartInfo("ln", "-s """ & standIn & """ """ & name & """") With {.WorkingDirectory = folder, .UseShellExecute = False}).WaitForExit()
+        End If
         Environment.SetEnvironmentVariable("PATH", folder & Path.PathSeparator & OldPath)
     End Sub
+
+    ''' <summary>The lines the stand-in printed, once it has ended (waits up to 10 seconds).</summary>
+    Public Function Output() As String()
+        Dim waited = Stopwatch.StartNew()
+        While Not File.Exists(OutputFile) AndAlso waited.Elapsed.TotalSeconds < 10
+            Threading.Thread.Sleep(50)
+        End While
+        Return File.ReadAllLines(OutputFile)
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Environment.SetEnvironmentVariable("PATH", OldPath)
