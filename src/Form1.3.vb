@@ -23,7 +23,8 @@ Partial Public Class Form1
         Directory.SetCurrentDirectory(getmafukindirectory & "\nodes")
 
         Dim myfiledialog As New OpenFileDialog()
-        If myfiledialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If myfiledialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+            Exit Sub
         End If
 
         Dim celeroton As String = myfiledialog.FileName
