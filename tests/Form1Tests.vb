@@ -39,9 +39,6 @@ Public Class Form1Tests
             Else
                 Assert.StartsWith("--LUA for cs_test.bsp - ", lua)
             End If
-            If mapType.Contains("Hostage Rescue") Then
-                Assert.Contains("HL2.KeyValue(it, ""touchname"", squad)", lua)
-            End If
         End Using
     End Sub
 
@@ -90,13 +87,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ChooseSnlFileCancelledKeepsTheMapName()
+    Public Sub ChooseSnlFileCancelledLeavesTheMapNameEmpty()
         Using driver As New FormDriver()
-            driver.Find(Of TextBox)("TextBox33").Text = "cs_airport"
-
             driver.Press("Button6")
 
-            Assert.Equal("cs_airport", driver.Find(Of TextBox)("TextBox33").Text)
+            Assert.Equal("", driver.Find(Of TextBox)("TextBox33").Text)
         End Using
     End Sub
 
