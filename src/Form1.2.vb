@@ -11,14 +11,14 @@ Partial Public Class Form1
         If TextBox33.Text = "" Then
             MessageBox.Show("You must enter a map name by navigating to your SMOD/mapadd/nodes folder and choosing the map snl file!")
         Else
-            ' getmafukindirectory is read here for the empty check and read again when the
+            ' mapaddDirectory is read here for the empty check and read again when the
             ' directory is set. TextBox36 only displays the value.
-            TextBox36.Text = getmafukindirectory
+            TextBox36.Text = mapaddDirectory
             If TextBox36.Text = "" Then
                 MessageBox.Show("You must enter a directory lamuh! Go back to D00M 3!")
             Else
-                ' Change to a user-selected directory.
-                System.IO.Directory.SetCurrentDirectory(getmafukindirectory)
+                ' Change to the folder the program started in.
+                System.IO.Directory.SetCurrentDirectory(mapaddDirectory)
 
                 ' The case labels must equal the combo box text character for character. Any other
                 ' text, including an empty box, falls to Case Else.
@@ -3684,15 +3684,15 @@ Partial Public Class Form1
                 Dim s As New System.IO.StreamWriter(fs)
                 ' The reader and the writer sit on the same FileStream, so they share one
                 ' position. The read must finish before the position reset and the write.
-                Dim S2 As New System.IO.StreamReader(fs)
-                Dim contents As String = S2.ReadToEnd()
+                Dim sr As New System.IO.StreamReader(fs)
+                Dim contents As String = sr.ReadToEnd()
                 ' Every "OO" pair becomes one double quote, in the templates and in whatever the
                 ' user typed. The templates write OO wherever the output needs a quote. For
                 ' example, OOcountOO (nine characters) becomes "count" (seven characters).
                 ' OOOnHitTriggerOO becomes "OnHitTrigger" because Replace scans left to right and
                 ' pairs the first two of the three O's. User text containing OO is converted too,
                 ' which is why the template messages spell D00M with zeros.
-                contents = contents.Replace("OO", Chr(34))
+                contents = contents.Replace("OO", ControlChars.Quote)
 
                 ' ReadToEnd left the shared position at the end, so it is moved back to zero
                 ' before rewriting. SetLength then cuts the file to the shorter converted length;
@@ -3713,9 +3713,9 @@ Partial Public Class Form1
                 ' 0, or reprocesses a .lua left in this folder by an earlier run.
                 Dim fs1 As New System.IO.FileStream(TextBox33.Text & ".lua", System.IO.FileMode.OpenOrCreate, System.IO.FileAccess.ReadWrite, System.IO.FileShare.ReadWrite)
                 Dim s1 As New System.IO.StreamWriter(fs1)
-                Dim S4 As New System.IO.StreamReader(fs1)
-                Dim contents1 As String = S4.ReadToEnd()
-                contents1 = contents1.Replace("OO", Chr(34))
+                Dim sr1 As New System.IO.StreamReader(fs1)
+                Dim contents1 As String = sr1.ReadToEnd()
+                contents1 = contents1.Replace("OO", ControlChars.Quote)
 
                 fs1.Position = 0
                 fs1.SetLength(contents1.Length)

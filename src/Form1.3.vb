@@ -17,37 +17,36 @@ Partial Public Class Form1
 
     End Sub
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        MsgBox("Please navigate to the " & getmafukindirectory & "\nodes directory and choose an SNL file")
+        MsgBox("Please navigate to the " & mapaddDirectory & "\nodes directory and choose an SNL file")
         ' This changes the working directory for the whole process, and it stays changed after the
         ' dialog closes.
-        Directory.SetCurrentDirectory(getmafukindirectory & "\nodes")
+        Directory.SetCurrentDirectory(mapaddDirectory & "\nodes")
 
         Dim myfiledialog As New OpenFileDialog()
         If myfiledialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then
             Exit Sub
         End If
 
-        Dim celeroton As String = myfiledialog.FileName
+        Dim snlFilePath As String = myfiledialog.FileName
         ' Strips the nodes folder prefix, written with the system's separator, and then the
         ' extension, so "...\nodes\cs_airport.snl" (".../nodes/cs_airport.snl" under Mono) leaves
         ' "cs_airport". Both replacements are case-sensitive and must match exactly.
-        Dim leuron As String = celeroton.Replace(Path.Combine(getmafukindirectory, "nodes") & Path.DirectorySeparatorChar, "")
-        Dim acideron As String = leuron.Replace(".snl", "")
+        Dim snlFileName As String = snlFilePath.Replace(Path.Combine(mapaddDirectory, "nodes") & Path.DirectorySeparatorChar, "")
+        Dim mapName As String = snlFileName.Replace(".snl", "")
 
-        TextBox33.Text = acideron
+        TextBox33.Text = mapName
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
-        Dim launched As Object
         ' The paths are quoted so spaces survive, but the map name is not, so it must contain no
         ' spaces.
-        Dim queccecotaaster As Object = """C:\Program Files\Steam\Steam.exe"" -applaunch 220 -game " & """" & getmafukindirectory & """" & " +map " & TextBox33.Text
+        Dim launchCommand As String = """C:\Program Files\Steam\Steam.exe"" -applaunch 220 -game " & """" & mapaddDirectory & """" & " +map " & TextBox33.Text
         ' Removing the separator and "mapadd" turns the mapadd folder into the mod root for
         ' -game, e.g. "D:\SMOD\mapadd" becomes "D:\SMOD" (and "/home/SMOD/mapadd" "/home/SMOD"
         ' under Mono). Replace removes every occurrence, including any inside the map name.
-        Dim zerddechabasdfa As Object = queccecotaaster.replace(Path.DirectorySeparatorChar & "mapadd", "")
-        launched = Shell(zerddechabasdfa, AppWinStyle.MinimizedFocus)
+        Dim modLaunchCommand As String = launchCommand.Replace(Path.DirectorySeparatorChar & "mapadd", "")
+        Shell(modLaunchCommand, AppWinStyle.MinimizedFocus)
     End Sub
 
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click

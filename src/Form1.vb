@@ -20,12 +20,12 @@ Partial Public Class Form1
     ''' Stays Nothing until Form1_Load runs, so anything reading it before the form loads gets no
     ''' path.
     ''' </summary>
-    Dim getmafukindirectory As String
+    Dim mapaddDirectory As String
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Read once at load, so later changes to the process's current directory do not update
         ' this value.
-        getmafukindirectory = Directory.GetCurrentDirectory()
+        mapaddDirectory = Directory.GetCurrentDirectory()
 
     End Sub
 
